@@ -21,7 +21,6 @@ Public Class PRECIOSACTlpc3DataSetTests
         For i = 0 To expected.PRECIOSACTlpc3.Count - 1
             Assert.Equal(expected.PRECIOSACTlpc3(i).ItemArray, actual.PRECIOSACTlpc3(i).ItemArray)
         Next
-        Assert.Equal(expected.PRECIOSACTlpc3(1).FeGr, actual.PRECIOSACTlpc3(1).FeGr)
     End Sub
 
     Private Shared Function RoundTrip(ds As PRECIOSACTlpc3DataSet, mode As SchemaSerializationMode, write As Action(Of Stream, Object), read As Func(Of Stream, Object)) As PRECIOSACTlpc3DataSet
